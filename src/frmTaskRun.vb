@@ -1,0 +1,6 @@
+' Closes the task-run window when the cancel button handler runs.
+Public Class frmTaskRun
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+End Class
