@@ -11,11 +11,11 @@ Public Class frmAbout
     ''' Process.Start passes the address to the shell, which opens it with the system's default
     ''' handler.
     ''' </summary>
-    Private Sub lblDescription_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblDescription_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDescription.Click
         Process.Start("http://www.softhouse.example")
     End Sub
 
-    Private Sub lblSpiderVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblSpiderVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSpiderVersion.Click
         Process.Start("http://www.softhouse.example")
     End Sub
 

@@ -13,11 +13,11 @@ Public Class frmPageFilter
         Me.Close()
     End Sub
 
-    Private Sub cmdDel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDel1.Click
         blnChanged = True
     End Sub
 
-    Private Sub cmdAdd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAdd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd1.Click
         blnChanged = True
     End Sub
 End Class
