@@ -1,0 +1,42 @@
+' Clicks the main window's menu commands as a user would and closes each dialog they open with its
+' own Cancel (or OK) button.
+Public Class MenuTests
+    ''' <summary>Clicks the menu item; once the modal dialog is idle, records it and clicks its close button.</summary>
+    Private Function OpenAndClose(ByVal item As ToolStripMenuItem, ByVal closeButton As String) As Form
+        Dim seen As Form = Nothing
+        Dim closer As EventHandler = Sub(s, e)
+                                         Dim f As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                         If seen Is Nothing AndAlso f IsNot Nothing AndAlso f.Modal Then
+                                             seen = f
+                                             CType(f.Controls.Find(closeButton, True)(0), Button).PerformClick()
+                                         End If
+                                     End Sub
+        AddHandler Application.Idle, closer
+        item.PerformClick()
+        RemoveHandler Application.Idle, closer
+        Assert.False(seen.Visible)
+        Return seen
+    End Function
+
+    <Fact>
+    Public Sub MenuCommandsOpenTheirWindowsAndCancelClosesThem()
+        Dim main As frmMDIspider = My.Forms.frmMDIspider
+        main.Show()
+        Dim dialogs As New Dictionary(Of ToolStripMenuItem, Type) From {
+            {main.mnuSystemDSN, GetType(frmDSN)}, {main.mnuSystemSearchPara, GetType(frmPageFilter)},
+            {main.mnuSystemFilter, GetType(frmSearchPara)}, {main.mnuSystemLog, GetType(frmShowSearchLog)},
+            {main.mnuTaskGen, GetType(frmTaskGen)}, {main.mnuTaskRun, GetType(frmTaskRun)},
+            {main.mnuSearchInt, GetType(frmIntManager)}, {main.mnuRecommend, GetType(frmRecommend)},
+            {main.mnuSitePageDel, GetType(frmPageDel)}, {main.mnuSiteStat, GetType(frmSiteStat)},
+            {main.mnuHelpUPdate, GetType(frmLiveUpdate)}}
+        For Each pair In dialogs
+            Assert.IsType(pair.Value, OpenAndClose(pair.Key, "cmdCancel"))
+        Next
+        Assert.IsType(Of frmAbout)(OpenAndClose(main.mnuHelpAbout, "cmdOK"))
+
+        main.mnuSearchBasic.PerformClick()
+        Assert.IsType(Of frmBasicSearch)(main.MdiChildren.Single())
+        main.mnuSystemExit.PerformClick()
+        Assert.False(main.Visible)
+    End Sub
+End Class
