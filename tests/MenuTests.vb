@@ -39,4 +39,27 @@ Public Class MenuTests
         main.mnuSystemExit.PerformClick()
         Assert.False(main.Visible)
     End Sub
+
+    <Fact>
+    Public Sub WebAddressesReachTheBrowser()
+        Dim log As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("SPIDER_BROWSER_LOG", log)
+        Dim main As frmMDIspider = My.Forms.frmMDIspider
+        main.Show()
+        main.mnuHelpVisit.PerformClick()
+        Dim update As New frmLiveUpdate()
+        update.Show()
+        update.cmdDownload.PerformClick()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(New frmAbout().lblDescription, {EventArgs.Empty})
+        Dim opened As String() = {}
+        For i As Integer = 1 To 50
+            opened = IO.File.ReadAllLines(log)
+            If opened.Length = 3 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Array.Sort(opened)
+        Assert.Equal(New String() {"http://www.miraro.example/spider/dbse.rar", "http://www.softhouse.example", "http://www.softhouse.example"}, opened)
+        update.Close()
+        main.Close()
+    End Sub
 End Class
