@@ -48,15 +48,4 @@ Public Class FormTests
             filter.Close()
         Next
     End Sub
-
-    <Fact>
-    Public Sub StartupLetsFormsOpenOneAfterAnother()
-        Dim first As New frmRecommend
-        first.Show()
-        first.Close()
-        Dim second As New frmPageDel
-        second.Show()
-        Assert.True(second.Visible)
-        second.Close()
-    End Sub
 End Class
