@@ -42,7 +42,7 @@ Partial Class frmMDIspider
         Me.StatusBarServer = New System.Windows.Forms.ToolStripStatusLabel
         Me.mnuHelpUPdate = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSearchInt = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripSeparator
         Me.SpiderMainMenu.SuspendLayout()
         Me.MainStatusStrip.SuspendLayout()
         Me.SuspendLayout()
@@ -320,6 +320,6 @@ Partial Class frmMDIspider
     Friend WithEvents StatusBarServer As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents mnuHelpUPdate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSearchInt As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
 
 End Class
