@@ -15,8 +15,8 @@ Partial Class frmMDIspider
         Me.mnuSystemDSN = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSearch = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSite = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuSystemSearchPara = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSystemFilter = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuSystemSearchPara = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuSystemLog = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator
@@ -58,7 +58,7 @@ Partial Class frmMDIspider
         '
         'mnuSystem
         '
-        Me.mnuSystem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSystemDSN, Me.mnuSystemSearchPara, Me.mnuSystemFilter, Me.ToolStripMenuItem1, Me.mnuSystemLog, Me.ToolStripMenuItem2, Me.mnuSystemExit})
+        Me.mnuSystem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSystemDSN, Me.mnuSystemFilter, Me.mnuSystemSearchPara, Me.ToolStripMenuItem1, Me.mnuSystemLog, Me.ToolStripMenuItem2, Me.mnuSystemExit})
         Me.mnuSystem.Name = "mnuSystem"
         Me.mnuSystem.Size = New System.Drawing.Size(59, 21)
         Me.mnuSystem.Text = "系统(&S)"
@@ -83,17 +83,17 @@ Partial Class frmMDIspider
         Me.mnuSite.Size = New System.Drawing.Size(62, 21)
         Me.mnuSite.Text = "管理(&M)"
         '
-        'mnuSystemSearchPara
-        '
-        Me.mnuSystemSearchPara.Name = "mnuSystemSearchPara"
-        Me.mnuSystemSearchPara.Size = New System.Drawing.Size(422, 22)
-        Me.mnuSystemSearchPara.Text = "网页过滤规则配置(&O)…"
-        '
         'mnuSystemFilter
         '
         Me.mnuSystemFilter.Name = "mnuSystemFilter"
         Me.mnuSystemFilter.Size = New System.Drawing.Size(422, 22)
-        Me.mnuSystemFilter.Text = "搜索引擎配置(&A)…"
+        Me.mnuSystemFilter.Text = "网页过滤规则配置(&O)…"
+        '
+        'mnuSystemSearchPara
+        '
+        Me.mnuSystemSearchPara.Name = "mnuSystemSearchPara"
+        Me.mnuSystemSearchPara.Size = New System.Drawing.Size(422, 22)
+        Me.mnuSystemSearchPara.Text = "搜索引擎配置(&A)…"
         '
         'ToolStripMenuItem1
         '
@@ -293,8 +293,8 @@ Partial Class frmMDIspider
     Friend WithEvents mnuSystemDSN As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSearch As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSite As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuSystemSearchPara As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSystemFilter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSystemSearchPara As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuSystemLog As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator

@@ -6,11 +6,11 @@ Public Class frmMDIspider
         frmDSN.ShowDialog(Me)
     End Sub
 
-    Private Sub mnuSystemSearchPara_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSystemSearchPara.Click
+    Private Sub mnuSystemFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSystemFilter.Click
         frmPageFilter.ShowDialog(Me)
     End Sub
 
-    Private Sub mnuSystemFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSystemFilter.Click
+    Private Sub mnuSystemSearchPara_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSystemSearchPara.Click
         frmSearchPara.ShowDialog(Me)
     End Sub
 

@@ -23,8 +23,8 @@ Public Class MenuTests
         Dim main As frmMDIspider = My.Forms.frmMDIspider
         main.Show()
         Dim dialogs As New Dictionary(Of ToolStripMenuItem, Type) From {
-            {main.mnuSystemDSN, GetType(frmDSN)}, {main.mnuSystemSearchPara, GetType(frmPageFilter)},
-            {main.mnuSystemFilter, GetType(frmSearchPara)}, {main.mnuSystemLog, GetType(frmShowSearchLog)},
+            {main.mnuSystemDSN, GetType(frmDSN)}, {main.mnuSystemFilter, GetType(frmPageFilter)},
+            {main.mnuSystemSearchPara, GetType(frmSearchPara)}, {main.mnuSystemLog, GetType(frmShowSearchLog)},
             {main.mnuTaskGen, GetType(frmTaskGen)}, {main.mnuTaskRun, GetType(frmTaskRun)},
             {main.mnuSearchInt, GetType(frmIntManager)}, {main.mnuRecommend, GetType(frmRecommend)},
             {main.mnuSitePageDel, GetType(frmPageDel)}, {main.mnuSiteStat, GetType(frmSiteStat)},
