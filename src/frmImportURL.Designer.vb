@@ -26,7 +26,7 @@ Partial Class frmImportURL
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtURL = New System.Windows.Forms.TextBox
-        Me.cmdBrose = New System.Windows.Forms.Button
+        Me.cmdBrowse = New System.Windows.Forms.Button
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.cmdCleanup = New System.Windows.Forms.Button
         Me.cmdRefresh = New System.Windows.Forms.Button
@@ -64,10 +64,10 @@ Partial Class frmImportURL
         Me.txtURL.Location = New System.Drawing.Point(167, 176)
         Me.txtURL.Name = "txtURL"
         Me.txtURL.Size = New System.Drawing.Size(145, 23)
-        Me.cmdBrose.Location = New System.Drawing.Point(322, 176)
-        Me.cmdBrose.Name = "cmdBrose"
-        Me.cmdBrose.Size = New System.Drawing.Size(145, 23)
-        Me.cmdBrose.Text = "浏览…"
+        Me.cmdBrowse.Location = New System.Drawing.Point(322, 176)
+        Me.cmdBrowse.Name = "cmdBrowse"
+        Me.cmdBrowse.Size = New System.Drawing.Size(145, 23)
+        Me.cmdBrowse.Text = "浏览…"
         Me.cmdCleanup.Location = New System.Drawing.Point(12, 204)
         Me.cmdCleanup.Name = "cmdCleanup"
         Me.cmdCleanup.Size = New System.Drawing.Size(145, 23)
@@ -90,7 +90,7 @@ Partial Class frmImportURL
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtURL)
-        Me.Controls.Add(Me.cmdBrose)
+        Me.Controls.Add(Me.cmdBrowse)
         Me.Controls.Add(Me.cmdCleanup)
         Me.Controls.Add(Me.cmdRefresh)
         Me.Name = "frmImportURL"
@@ -108,7 +108,7 @@ Partial Class frmImportURL
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtURL As System.Windows.Forms.TextBox
-    Friend WithEvents cmdBrose As System.Windows.Forms.Button
+    Friend WithEvents cmdBrowse As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents cmdCleanup As System.Windows.Forms.Button
     Friend WithEvents cmdRefresh As System.Windows.Forms.Button
