@@ -40,7 +40,7 @@ Partial Class frmMDIspider
         Me.StatusBarNote = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolStripStatusLabel3 = New System.Windows.Forms.ToolStripStatusLabel
         Me.StatusBarServer = New System.Windows.Forms.ToolStripStatusLabel
-        Me.mnuHelpUPdate = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuHelpUpdate = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSearchInt = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripSeparator
         Me.SpiderMainMenu.SuspendLayout()
@@ -167,7 +167,7 @@ Partial Class frmMDIspider
         '
         'mnuHelp
         '
-        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpContent, Me.mnuHelpVisit, Me.mnuHelpUPdate, Me.mnuHelpAbout})
+        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpContent, Me.mnuHelpVisit, Me.mnuHelpUpdate, Me.mnuHelpAbout})
         Me.mnuHelp.Name = "mnuHelp"
         Me.mnuHelp.Size = New System.Drawing.Size(59, 21)
         Me.mnuHelp.Text = "帮助(&H)"
@@ -252,11 +252,11 @@ Partial Class frmMDIspider
         Me.StatusBarServer.Text = " "
         Me.StatusBarServer.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'mnuHelpUPdate
+        'mnuHelpUpdate
         '
-        Me.mnuHelpUPdate.Name = "mnuHelpUPdate"
-        Me.mnuHelpUPdate.Size = New System.Drawing.Size(148, 22)
-        Me.mnuHelpUPdate.Text = "更新(&U)…"
+        Me.mnuHelpUpdate.Name = "mnuHelpUpdate"
+        Me.mnuHelpUpdate.Size = New System.Drawing.Size(148, 22)
+        Me.mnuHelpUpdate.Text = "更新(&U)…"
         '
         'mnuSearchInt
         '
@@ -318,7 +318,7 @@ Partial Class frmMDIspider
     Friend WithEvents StatusBarNote As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StatusBarServer As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents mnuHelpUPdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpUpdate As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSearchInt As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
 

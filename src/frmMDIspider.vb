@@ -55,7 +55,7 @@ Public Class frmMDIspider
         Process.Start("http://www.softhouse.example")
     End Sub
 
-    Private Sub mnuHelpUPdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpUPdate.Click
+    Private Sub mnuHelpUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpUpdate.Click
         frmLiveUpdate.ShowDialog(Me)
     End Sub
 

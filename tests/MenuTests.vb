@@ -28,7 +28,7 @@ Public Class MenuTests
             {main.mnuTaskGen, GetType(frmTaskGen)}, {main.mnuTaskRun, GetType(frmTaskRun)},
             {main.mnuSearchInt, GetType(frmIntManager)}, {main.mnuRecommend, GetType(frmRecommend)},
             {main.mnuSitePageDel, GetType(frmPageDel)}, {main.mnuSiteStat, GetType(frmSiteStat)},
-            {main.mnuHelpUPdate, GetType(frmLiveUpdate)}}
+            {main.mnuHelpUpdate, GetType(frmLiveUpdate)}}
         For Each pair In dialogs
             Assert.IsType(pair.Value, OpenAndClose(pair.Key, "cmdCancel"))
         Next
