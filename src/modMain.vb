@@ -4,7 +4,7 @@
 ' DrawMenuBar to repaint.
 Option Explicit On
 
-Imports System.data.SqlClient
+Imports System.Data.SqlClient
 Imports System.Net.Mail
 Imports Microsoft.Win32
 
